@@ -138,6 +138,20 @@ Namespace Global.System.Data.OleDb
         Inherits DbDataAdapter
     End Class
 
+    ' Jet's LIKE, which ignores the case of every letter where SQLite's own ignores it for A-Z alone.
+    ' Mono.Data.Sqlite finds it by its attribute and puts it in place of like() on every connection.
+    <SqliteFunction(Name:="like", Arguments:=2, FuncType:=FunctionType.Scalar)>
+    Friend Class JetLike
+        Inherits SqliteFunction
+
+        Public Overrides Function Invoke(ByVal args() As Object) As Object
+            If IsDBNull(args(0)) OrElse IsDBNull(args(1)) Then Return DBNull.Value
+            Dim pattern As String = "^" & Text.RegularExpressions.Regex.Escape(CStr(args(0))).Replace("%", ".*").Replace("_", ".") & "$"
+            Dim options As Text.RegularExpressions.RegexOptions = Text.RegularExpressions.RegexOptions.IgnoreCase Or Text.RegularExpressions.RegexOptions.Singleline
+            Return If(Text.RegularExpressions.Regex.IsMatch(CStr(args(1)), pattern, options), 1L, 0L)
+        End Function
+    End Class
+
     Public Class OleDbParameter
         Inherits DbParameter
 

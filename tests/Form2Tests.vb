@@ -110,6 +110,9 @@ Public Class Form2Tests
         box.Text = "Berg%"
         Click(form, "Sök")
         Assert.Equal({"Berg Höst 80 3", "Bergström Vår 68 5"}, Shown(Grid(form)))
+        box.Text = "BERGSTRÖM"
+        Click(form, "Sök")
+        Assert.Equal({"Bergström Vår 68 5"}, Shown(Grid(form)))
         box.Text = "Nilsson"
         Click(form, "Sök")
         Assert.Empty(Shown(Grid(form)))
