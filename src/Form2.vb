@@ -29,9 +29,9 @@ Public Class Form2
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim Form15 As New Form5
-        Form15.Show()
-        Form15 = Nothing
+        Dim reports As New Form5
+        reports.Show()
+        reports = Nothing
         OleDbConnection1.Close()
     End Sub
 End Class
